@@ -404,7 +404,105 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Each note handler switches its own flag and redraws the board.
+    ''' </summary>
+    Sub eclicked()
+        enote = Not enote
+        showme()
+    End Sub
 
+    Sub fclicked()
+        f = Not f
+        showme()
+    End Sub
 
+    Sub fshclicked()
+        fsh = Not fsh
+        showme()
+    End Sub
+
+    Sub gclicked()
+        g = Not g
+        showme()
+    End Sub
+
+    Sub gshclicked()
+        gsh = Not gsh
+        showme()
+    End Sub
+
+    Sub aclicked()
+        a = Not a
+        showme()
+    End Sub
+
+    Sub ashclicked()
+        ash = Not ash
+        showme()
+    End Sub
+
+    Sub bclicked()
+        b = Not b
+        showme()
+    End Sub
+
+    Sub cclicked()
+        c = Not c
+        showme()
+    End Sub
+
+    Sub cshclicked()
+        csh = Not csh
+        showme()
+    End Sub
+
+    Sub dclicked()
+        d = Not d
+        showme()
+    End Sub
+
+    Sub dshclicked()
+        dsh = Not dsh
+        showme()
+    End Sub
+
+    ''' <summary>
+    ''' Moves every flag n half steps up the chromatic order E to D#, wrapping round from D# to E.
+    ''' transup(11) is one half step down and transup(10) a whole step down.
+    ''' </summary>
+    Sub transup(ByVal n As Integer)
+        Dim old() As Boolean = {enote, f, fsh, g, gsh, a, ash, b, c, csh, d, dsh}
+        n = 12 - n
+        enote = old(n Mod 12)
+        f = old((n + 1) Mod 12)
+        fsh = old((n + 2) Mod 12)
+        g = old((n + 3) Mod 12)
+        gsh = old((n + 4) Mod 12)
+        a = old((n + 5) Mod 12)
+        ash = old((n + 6) Mod 12)
+        b = old((n + 7) Mod 12)
+        c = old((n + 8) Mod 12)
+        csh = old((n + 9) Mod 12)
+        d = old((n + 10) Mod 12)
+        dsh = old((n + 11) Mod 12)
+        showme()
+    End Sub
+
+    Sub reset()
+        enote = False
+        f = False
+        fsh = False
+        g = False
+        gsh = False
+        a = False
+        ash = False
+        b = False
+        c = False
+        csh = False
+        d = False
+        dsh = False
+        showme()
+    End Sub
 
 End Class
