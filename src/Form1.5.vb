@@ -125,23 +125,35 @@ Partial Public Class Form1
             cki1 = 0
         End Try
 
-        Dim ofd2 As OpenFileDialog = New OpenFileDialog()
+        ' A missing or short second file is caught the same way as the first, so the checks
+        ' below call failreg.
+        Try
+            Dim ofd2 As OpenFileDialog = New OpenFileDialog()
 
-        ofd2.FileName = "C:\Program Files\VID_0505200\newsys.dsh"
-        ' This read has no Try, so a missing or short second file throws out of checkreg instead
-        ' of calling failreg.
-        fStreamW2 = CType(ofd2.OpenFile, FileStream)
+            ofd2.FileName = "C:\Program Files\VID_0505200\newsys.dsh"
+            fStreamW2 = CType(ofd2.OpenFile, FileStream)
 
-        cka2 = fStreamW2.ReadByte
-        ckb2 = fStreamW2.ReadByte
-        ckc2 = fStreamW2.ReadByte
-        ckd2 = fStreamW2.ReadByte
-        cke2 = fStreamW2.ReadByte
-        ckf2 = fStreamW2.ReadByte
-        ckg2 = fStreamW2.ReadByte
-        ckh2 = fStreamW2.ReadByte
-        cki2 = fStreamW2.ReadByte
-        fStreamW2.Close()
+            cka2 = fStreamW2.ReadByte
+            ckb2 = fStreamW2.ReadByte
+            ckc2 = fStreamW2.ReadByte
+            ckd2 = fStreamW2.ReadByte
+            cke2 = fStreamW2.ReadByte
+            ckf2 = fStreamW2.ReadByte
+            ckg2 = fStreamW2.ReadByte
+            ckh2 = fStreamW2.ReadByte
+            cki2 = fStreamW2.ReadByte
+            fStreamW2.Close()
+        Catch ex As Exception
+            cka2 = 0
+            ckb2 = 0
+            ckc2 = 0
+            ckd2 = 0
+            cke2 = 0
+            ckf2 = 0
+            ckg2 = 0
+            ckh2 = 0
+            cki2 = 0
+        End Try
 
         ' The checks do not stop at the first failure. failreg runs once for each failed check, so
         ' its message box can appear several times.

@@ -19,6 +19,8 @@ Public MustInherit Class FormTest
         For Each p As String In {RegGmm, RegProgramFiles, "playsound.log"}
             File.Delete(p)
         Next
+        boxes.Clear()
+        paths.Clear()
         answer = New Timer With {.Interval = 50}
         answer.Start()
     End Sub
