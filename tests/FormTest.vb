@@ -73,6 +73,13 @@ Public MustInherit Class FormTest
         Return String.Join(" ", picked)
     End Function
 
+    ''' <summary>The notes a scale file marks as picked, E to D#, one byte each.</summary>
+    Protected Shared Function Saved(ByVal path As String) As String
+        Dim bytes() As Byte = File.ReadAllBytes(path)
+        Assert.That(bytes.Length, Iz.EqualTo(12))
+        Return String.Join(" ", Enumerable.Range(0, 12).Where(Function(i) bytes(i) <> 0).Select(Function(i) Notes(i)))
+    End Function
+
     Protected Shared Function Uses(ByVal path As String) As Byte
         Return File.ReadAllBytes(path)(5)
     End Function
