@@ -35,18 +35,17 @@ Public MustInherit Class FormTest
     End Sub
 
     ''' <summary>Starts the form with both registration files showing this many uses left.</summary>
-    Protected Function Start(ByVal uses As Byte) As Form1
+    Protected Sub Start(ByVal uses As Byte)
         WriteReg(RegGmm, uses)
         WriteReg(RegProgramFiles, uses)
-        Return Start()
-    End Function
+        Start()
+    End Sub
 
-    Protected Function Start() As Form1
+    Protected Sub Start()
         form = New Form1()
         form.Show()
         Application.DoEvents()
-        Return form
-    End Function
+    End Sub
 
     Protected Function Ctl(ByVal name As String) As Control
         Return form.Controls(name)
