@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' repainting during a scale, which is why every colour or image change below is followed by an
     ''' explicit Refresh.
     ''' </summary>
-    Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
     ''' <summary>
     ''' Plays every note whose flag is set, always in the fixed order E, F, F#, G, G#, A, A#, B, C,
     ''' C#, D, D#, and then runs the same twelve checks a second time. Both passes share one

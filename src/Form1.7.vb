@@ -50,35 +50,44 @@ Partial Public Class Form1
                     ' bytes are written.
                     transup(1)
                     Dim st1 As IO.FileStream
-                    ' OpenFile creates the file, replacing any existing file of the same name.
-                    st1 = saveFileDialog1.OpenFile
-                    ' The byte order starts at E, not C, and is the file layout. A True flag
-                    ' converts to 255 and a False flag to 0.
-                    mx = enote
-                    st1.WriteByte(mx)
-                    mx = f
-                    st1.WriteByte(mx)
-                    mx = fsh
-                    st1.WriteByte(mx)
-                    mx = g
-                    st1.WriteByte(mx)
-                    mx = gsh
-                    st1.WriteByte(mx)
-                    mx = a
-                    st1.WriteByte(mx)
-                    mx = ash
-                    st1.WriteByte(mx)
-                    mx = b
-                    st1.WriteByte(mx)
-                    mx = c
-                    st1.WriteByte(mx)
-                    mx = csh
-                    st1.WriteByte(mx)
-                    mx = d
-                    st1.WriteByte(mx)
-                    mx = dsh
-                    st1.WriteByte(mx)
-                    st1.Close()
+                    Try
+                        ' OpenFile creates the file, replacing any existing file of the same name.
+                        st1 = saveFileDialog1.OpenFile
+                        ' The byte order starts at E, not C, and is the file layout. A True flag
+                        ' converts to 255 and a False flag to 0.
+                        mx = enote
+                        st1.WriteByte(mx)
+                        mx = f
+                        st1.WriteByte(mx)
+                        mx = fsh
+                        st1.WriteByte(mx)
+                        mx = g
+                        st1.WriteByte(mx)
+                        mx = gsh
+                        st1.WriteByte(mx)
+                        mx = a
+                        st1.WriteByte(mx)
+                        mx = ash
+                        st1.WriteByte(mx)
+                        mx = b
+                        st1.WriteByte(mx)
+                        mx = c
+                        st1.WriteByte(mx)
+                        mx = csh
+                        st1.WriteByte(mx)
+                        mx = d
+                        st1.WriteByte(mx)
+                        mx = dsh
+                        st1.WriteByte(mx)
+                        st1.Close()
+                    Catch ex As Exception
+                        ' A name that cannot be a file name stops here, at the first key. The
+                        ' keys not reached still owe their transup(1), so the closing transup(1)
+                        ' brings the scale back as it was.
+                        MessageBox.Show("No scale files were created" & vbCrLf & "An error occured with the name", "Error creating scales", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        transup(12 - inx)
+                        Exit For
+                    End Try
                 End If
             Next inx
         Else

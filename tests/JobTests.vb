@@ -39,6 +39,17 @@ Public Class ScaleFileTests
         Assert.That(Ctl("TextBox1").Visible, Iz.False)
     End Sub
 
+    <Test> Public Sub TwelveScaleSaveWithANameThatCannotBeAFileNameKeepsTheScale()
+        Start(5)
+        Pick("E", "C")
+        form.MenuItem35.PerformClick()
+        Ctl("TextBox1").Text = "Major/Minor"
+        Click(Ctl("Label19"))
+        Assert.That(boxes.Last(), Iz.EqualTo("Error creating scales"))
+        Assert.That(Scale(), Iz.EqualTo("E C"))
+        Assert.That(Ctl("TextBox1").Visible, Iz.False)
+    End Sub
+
     <Test> Public Sub TwelveScaleSaveWithoutANameWritesNothingAndCancelEmptiesTheName()
         Start(5)
         form.MenuItem35.PerformClick()
