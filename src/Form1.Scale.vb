@@ -565,7 +565,6 @@ Partial Public Class Form1
         tmp = ""
 
         Dim oSaveFileDialog As New SaveFileDialog
-        Dim fndir As String
 
 
         oSaveFileDialog.Filter = "Guitar Mode Maker scale  *.gmm.txt" & "|"
@@ -577,7 +576,6 @@ Partial Public Class Form1
         If oSaveFileDialog.FileName <> "" Then
 
             pfile = FreeFile()
-            fndir = oSaveFileDialog.FileName()
 
             ' ".gmm.txt" is always appended to the chosen name. For example, choosing "scale"
             ' writes "scale.gmm.txt".
@@ -803,8 +801,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
-        Dim filename As String = ""
-        Dim pfile As Integer
         Dim r As Integer
 
         ' The labels become visible before the dialog opens, so they show even if the user
@@ -824,11 +820,7 @@ Partial Public Class Form1
         ' On cancel the flags keep their current values.
         If oOpenFileDialog.FileName <> "" Then
 
-            pfile = FreeFile()
-
-            filename = oOpenFileDialog.FileName()
-
-            Label18.Text = filename
+            Label18.Text = oOpenFileDialog.FileName
             Dim myf As FileStream = CType(oOpenFileDialog.OpenFile(), FileStream)
 
             ' The twelve bytes are read in the same order MenuItem5_Click writes them: E, F, F#,
@@ -894,8 +886,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
-        Dim filename As String = ""
-        Dim pfile As Integer
         Dim r As Byte
 
         Dim oSaveFileDialog As New SaveFileDialog
@@ -908,10 +898,6 @@ Partial Public Class Form1
         oSaveFileDialog.ShowDialog()
 
         If oSaveFileDialog.FileName <> "" Then
-
-            pfile = FreeFile()
-
-            filename = oSaveFileDialog.FileName()
 
             ' OpenFile creates the file or replaces an existing one, so the saved file holds
             ' exactly the twelve bytes written below.

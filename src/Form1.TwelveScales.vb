@@ -1,4 +1,3 @@
-Imports Microsoft.Win32
 Imports Microsoft.VisualBasic
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
@@ -10,7 +9,6 @@ Partial Public Class Form1
         ' Index 0 is left unused so that key 1 to 12 maps straight onto C to B.
         ReDim sname(12)
         Dim txx As String
-        Dim fn As String
         sname(1) = "C"
         sname(2) = "C#"
         sname(3) = "D"
@@ -28,9 +26,6 @@ Partial Public Class Form1
         ' With an empty name no file is written, but the reset below still runs.
         If txx <> "" Then
             For inx = 1 To 12
-                Dim fr As Integer
-                Dim ls1 As String
-                ls1 = ""
                 Dim saveFileDialog1 As New SaveFileDialog()
                 saveFileDialog1.Filter = "Guitar Mode Maker scale  *.gs2|*.gs2"
                 saveFileDialog1.Title = "Save Guitar Mode Maker Text File "
@@ -41,8 +36,6 @@ Partial Public Class Form1
                 Dim mx As Byte
 
                 If saveFileDialog1.FileName <> "" Then
-                    fr = FreeFile()
-                    ls1 = saveFileDialog1.FileName
                     Label19.Text = saveFileDialog1.FileName
                     Label19.Show()
                     Label19.Refresh()
