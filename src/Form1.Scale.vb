@@ -484,9 +484,9 @@ Partial Public Class Form1
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         'export text file
 
-        Dim fn As String = " "
-        Dim tmp As String
-        Dim tmp2 As String
+        Dim notelist As String = " "
+        Dim chartrow As String
+        Dim textfile As String
         Dim pfile As Integer
 
         ' Every cell mark is reset to "|" before each export. Without this, a note cleared since
@@ -505,64 +505,64 @@ Partial Public Class Form1
         dshc = "|"
 
         ' The flags are checked in chromatic order from E, so the note list is always ordered E to
-        ' D#, whatever order the notes were picked in. For example, with A and E selected, fn
-        ' becomes " E  A  ", including the leading space from its start value.
+        ' D#, whatever order the notes were picked in. For example, with A and E selected,
+        ' notelist becomes " E  A  ", including the leading space from its start value.
         If enote = True Then
             ec = "X"
-            fn = fn & "E  "
+            notelist = notelist & "E  "
         End If
         If f = True Then
             fc = "X"
-            fn = fn & "F  "
+            notelist = notelist & "F  "
         End If
         If fsh = True Then
             fshc = "X"
             ' Accidentals take their names from the header button captions, so the note list
             ' follows the last sharp or flat menu choice. The chart cells show only X or |, so the
             ' chart is unaffected by that choice.
-            fn = fn & Button94.Text & "  "
+            notelist = notelist & Button94.Text & "  "
         End If
         If g = True Then
             gc = "X"
-            fn = fn & "G  "
+            notelist = notelist & "G  "
         End If
         If gsh = True Then
             gshc = "X"
-            fn = fn & Button96.Text & "  "
+            notelist = notelist & Button96.Text & "  "
         End If
         If a = True Then
             ac = "X"
-            fn = fn & "A  "
+            notelist = notelist & "A  "
         End If
         If ash = True Then
             ashc = "X"
-            fn = fn & Button98.Text & "  "
+            notelist = notelist & Button98.Text & "  "
         End If
         If b = True Then
             bc = "X"
-            fn = fn & "B  "
+            notelist = notelist & "B  "
         End If
         If c = True Then
             cc = "X"
-            fn = fn & "C  "
+            notelist = notelist & "C  "
         End If
         If csh = True Then
             cshc = "X"
-            fn = fn & Button101.Text & "  "
+            notelist = notelist & Button101.Text & "  "
         End If
         If d = True Then
             dc = "X"
-            fn = fn & "D  "
+            notelist = notelist & "D  "
         End If
         If dsh = True Then
             dshc = "X"
-            fn = fn & Button103.Text & "  "
+            notelist = notelist & Button103.Text & "  "
         End If
 
-        ' tmp2 stays empty when the dialog is cancelled, and that skips the open-and-notify step
-        ' at the end.
-        tmp2 = ""
-        tmp = ""
+        ' textfile stays empty when the dialog is cancelled, and that skips the open-and-notify
+        ' step at the end.
+        textfile = ""
+        chartrow = ""
 
         Dim oSaveFileDialog As New SaveFileDialog
 
@@ -579,18 +579,18 @@ Partial Public Class Form1
 
             ' ".gmm.txt" is always appended to the chosen name. For example, choosing "scale"
             ' writes "scale.gmm.txt".
-            tmp2 = oSaveFileDialog.FileName() & ".gmm.txt"
+            textfile = oSaveFileDialog.FileName & ".gmm.txt"
             ' OpenMode.Output creates the file or overwrites an existing one.
-            FileOpen(pfile, tmp2, OpenMode.Output)
+            FileOpen(pfile, textfile, OpenMode.Output)
 
             PrintLine(pfile, "Sample Works")
             PrintLine(pfile, "Guitar Mode Maker 3.0 Guitar Scale Printout")
             PrintLine(pfile, "")
             PrintLine(pfile, "")
             ' This prints the full path, not only the file name.
-            PrintLine(pfile, "Scale: " & tmp2)
+            PrintLine(pfile, "Scale: " & textfile)
             PrintLine(pfile, "")
-            PrintLine(pfile, "Note List: " & fn)
+            PrintLine(pfile, "Note List: " & notelist)
             PrintLine(pfile, "")
             ' The date comes from the DateTimePicker rather than the clock, so it is whatever date
             ' the picker currently shows.
@@ -605,102 +605,102 @@ Partial Public Class Form1
             ' The open-string row marks a selected note with O and an unselected one with *. It
             ' reads the flags directly instead of the cell strings, and it pads each cell with
             ' three dashes except the last.
-            tmp = "(0)   -"
+            chartrow = "(0)   -"
             If enote = True Then
-                tmp = tmp & "O---"
+                chartrow = chartrow & "O---"
             Else
-                tmp = tmp & "*---"
+                chartrow = chartrow & "*---"
             End If
             If a = True Then
-                tmp = tmp & "O---"
+                chartrow = chartrow & "O---"
             Else
-                tmp = tmp & "*---"
+                chartrow = chartrow & "*---"
             End If
             If d = True Then
-                tmp = tmp & "O---"
+                chartrow = chartrow & "O---"
             Else
-                tmp = tmp & "*---"
+                chartrow = chartrow & "*---"
             End If
             If g = True Then
-                tmp = tmp & "O---"
+                chartrow = chartrow & "O---"
             Else
-                tmp = tmp & "*---"
+                chartrow = chartrow & "*---"
             End If
             If b = True Then
-                tmp = tmp & "O---"
+                chartrow = chartrow & "O---"
             Else
-                tmp = tmp & "*---"
+                chartrow = chartrow & "*---"
             End If
             If enote = True Then
-                tmp = tmp & "O-"
+                chartrow = chartrow & "O-"
             Else
-                tmp = tmp & "*-"
+                chartrow = chartrow & "*-"
             End If
 
-            PrintLine(pfile, tmp)
+            PrintLine(pfile, chartrow)
 
             ' Each fret row lists the six strings in the order low E, A, D, G, B, high E, and each
             ' cell is the note that string sounds at this fret. Fret 1 is one semitone above the
             ' open strings E A D G B E, so the row reads F, A#, D#, G#, C, F.
-            tmp = "(1)    " & fc & "   " & ashc & "   " & dshc & "   " & gshc & "   " & cc & "   " & fc
-            PrintLine(pfile, tmp)
+            chartrow = "(1)    " & fc & "   " & ashc & "   " & dshc & "   " & gshc & "   " & cc & "   " & fc
+            PrintLine(pfile, chartrow)
 
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
-            tmp = "(2)    " & fshc & "   " & bc & "   " & ec & "   " & ac & "   " & cshc & "   " & fshc
-            PrintLine(pfile, tmp)
+            chartrow = "(2)    " & fshc & "   " & bc & "   " & ec & "   " & ac & "   " & cshc & "   " & fshc
+            PrintLine(pfile, chartrow)
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
             ' Three semitones above E, A, D, G, B, E give G, C, F, A#, D, G, which matches the
             ' cells in this row.
-            tmp = "(3)    " & gc & "   " & cc & "   " & fc & "   " & ashc & "   " & dc & "   " & gc
-            PrintLine(pfile, tmp)
+            chartrow = "(3)    " & gc & "   " & cc & "   " & fc & "   " & ashc & "   " & dc & "   " & gc
+            PrintLine(pfile, chartrow)
 
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
-            tmp = "(4)    " & gshc & "   " & cshc & "   " & fshc & "   " & bc & "   " & dshc & "   " & gshc
-            PrintLine(pfile, tmp)
+            chartrow = "(4)    " & gshc & "   " & cshc & "   " & fshc & "   " & bc & "   " & dshc & "   " & gshc
+            PrintLine(pfile, chartrow)
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
-            tmp = "(5)    " & ac & "   " & dc & "   " & gc & "   " & cc & "   " & ec & "   " & ac
-            PrintLine(pfile, tmp)
-
-            PrintLine(pfile, "       |---|---|---|---|---| ")
-
-            tmp = "(6)    " & ashc & "   " & dshc & "   " & gshc & "   " & cshc & "   " & fc & "   " & ashc
-            PrintLine(pfile, tmp)
+            chartrow = "(5)    " & ac & "   " & dc & "   " & gc & "   " & cc & "   " & ec & "   " & ac
+            PrintLine(pfile, chartrow)
 
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
-            tmp = "(7)    " & bc & "   " & ec & "   " & ac & "   " & dc & "   " & fshc & "   " & bc
-            PrintLine(pfile, tmp)
+            chartrow = "(6)    " & ashc & "   " & dshc & "   " & gshc & "   " & cshc & "   " & fc & "   " & ashc
+            PrintLine(pfile, chartrow)
 
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
-            tmp = "(8)    " & cc & "   " & fc & "   " & ashc & "   " & dshc & "   " & gc & "   " & cc
-            PrintLine(pfile, tmp)
+            chartrow = "(7)    " & bc & "   " & ec & "   " & ac & "   " & dc & "   " & fshc & "   " & bc
+            PrintLine(pfile, chartrow)
 
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
-            tmp = "(9)    " & cshc & "   " & fshc & "   " & bc & "   " & ec & "   " & gshc & "   " & cshc
-            PrintLine(pfile, tmp)
+            chartrow = "(8)    " & cc & "   " & fc & "   " & ashc & "   " & dshc & "   " & gc & "   " & cc
+            PrintLine(pfile, chartrow)
 
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
-            tmp = "(10)   " & dc & "   " & gc & "   " & cc & "   " & fc & "   " & ac & "   " & dc
-            PrintLine(pfile, tmp)
+            chartrow = "(9)    " & cshc & "   " & fshc & "   " & bc & "   " & ec & "   " & gshc & "   " & cshc
+            PrintLine(pfile, chartrow)
 
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
-            tmp = "(11)   " & dshc & "   " & gshc & "   " & cshc & "   " & fshc & "   " & ashc & "   " & dshc
-            PrintLine(pfile, tmp)
+            chartrow = "(10)   " & dc & "   " & gc & "   " & cc & "   " & fc & "   " & ac & "   " & dc
+            PrintLine(pfile, chartrow)
+
+            PrintLine(pfile, "       |---|---|---|---|---| ")
+
+            chartrow = "(11)   " & dshc & "   " & gshc & "   " & cshc & "   " & fshc & "   " & ashc & "   " & dshc
+            PrintLine(pfile, chartrow)
 
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
             ' Fret 12 is an octave above the open strings, so it repeats the open-row notes E, A,
             ' D, G, B, E.
-            tmp = "(12)   " & ec & "   " & ac & "   " & dc & "   " & gc & "   " & bc & "   " & ec
-            PrintLine(pfile, tmp)
+            chartrow = "(12)   " & ec & "   " & ac & "   " & dc & "   " & gc & "   " & bc & "   " & ec
+            PrintLine(pfile, chartrow)
 
             PrintLine(pfile, "       |---|---|---|---|---| ")
 
@@ -728,11 +728,11 @@ Partial Public Class Form1
         End If
 
 
-        If tmp2 <> "" Then
+        If textfile <> "" Then
             Try
                 ' Process.Start opens the file with the program that Windows associates with its
                 ' extension.
-                System.Diagnostics.Process.Start(tmp2)
+                System.Diagnostics.Process.Start(textfile)
             Catch ex As Exception
                 MessageBox.Show("Unable to open text file?         ", "Unable to open file", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -881,8 +881,8 @@ Partial Public Class Form1
             myf.Close()
         End If
 
-        ' ShowMe also runs after a cancel, with the flags unchanged.
-        ShowMe()
+        ' showme also runs after a cancel, with the flags unchanged.
+        showme()
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click

@@ -5,33 +5,33 @@ Partial Public Class Form1
     Private Sub Label19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label19.Click
         transup(11)
         Dim inx As Integer
-        Dim sname() As String
+        Dim keyname() As String
         ' Index 0 is left unused so that key 1 to 12 maps straight onto C to B.
-        ReDim sname(12)
-        Dim txx As String
-        sname(1) = "C"
-        sname(2) = "C#"
-        sname(3) = "D"
-        sname(4) = "D#"
-        sname(5) = "E"
-        sname(6) = "F"
-        sname(7) = "F#"
-        sname(8) = "G"
-        sname(9) = "G#"
-        sname(10) = "A"
-        sname(11) = "A#"
-        sname(12) = "B"
+        ReDim keyname(12)
+        Dim scalename As String
+        keyname(1) = "C"
+        keyname(2) = "C#"
+        keyname(3) = "D"
+        keyname(4) = "D#"
+        keyname(5) = "E"
+        keyname(6) = "F"
+        keyname(7) = "F#"
+        keyname(8) = "G"
+        keyname(9) = "G#"
+        keyname(10) = "A"
+        keyname(11) = "A#"
+        keyname(12) = "B"
 
-        txx = TextBox1.Text
+        scalename = TextBox1.Text
         ' With an empty name no file is written, but the reset below still runs.
-        If txx <> "" Then
+        If scalename <> "" Then
             For inx = 1 To 12
                 Dim saveFileDialog1 As New SaveFileDialog()
                 saveFileDialog1.Filter = "Guitar Mode Maker scale  *.gs2|*.gs2"
                 saveFileDialog1.Title = "Save Guitar Mode Maker Text File "
                 ' Key name plus scale name, e.g. "C#" and "Blues" give "C#Blues.gs2". The dialog
                 ' is never shown, so this name alone picks the file.
-                saveFileDialog1.FileName = sname(inx) & txx & ".gs2"
+                saveFileDialog1.FileName = keyname(inx) & scalename & ".gs2"
 
                 Dim mx As Byte
 
