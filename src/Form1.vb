@@ -3,22 +3,8 @@ Partial Public Class Form1
 
 #Region " Windows Form Designer generated code "
 
-    ''' <summary>
-    ''' These fields sit in the designer region, so the Windows Forms designer rewrites them when
-    ''' the form is saved, and hand edits here can be lost. Friend lets other code in the same
-    ''' assembly reach each button directly.
-    ''' </summary>
     Friend WithEvents Button3 As System.Windows.Forms.Button
-    ''' <summary>
-    ''' WithEvents is what allows a method elsewhere in the form to declare Handles ButtonN.Click.
-    ''' Removing it, or renaming a field without updating that clause, fails to compile.
-    ''' </summary>
     Friend WithEvents Button4 As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Assigning a new Button to one of these fields moves its Handles-bound handlers to the new
-    ''' instance. Setting the field to Nothing detaches them, so the old control then runs no action
-    ''' when clicked.
-    ''' </summary>
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents Button7 As System.Windows.Forms.Button
